@@ -356,12 +356,12 @@ Public Class frmMain
                 Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt", True)
                 sw.Write("<html>" & _
                         "<body bgcolor=" & _
-                        CStr(txtSample.BackColor.ToArgb) & _
+                        ColorTranslator.ToHtml(txtSample.BackColor) & _
                         "><font color=" & _
-                        CStr(txtSample.ForeColor.ToArgb) & _
-                        " face=" & _
+                        ColorTranslator.ToHtml(txtSample.ForeColor) & _
+                        " face=""" & _
                         CStr(txtSample.Font.FontFamily.Name) & _
-                        ">" & _
+                        """>" & _
                         "<p>")
                 If txtSample.Font.Bold = True Then sw.Write("<strong>")
                 If txtSample.Font.Italic = True Then sw.Write("<i>")
@@ -374,7 +374,20 @@ Public Class frmMain
             ElseIf IO.File.Exists("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt") = False Then
                 MessageBox.Show("Trying 1b")
                 Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt")
-                sw.Write(txtOutput.Text)
+                sw.Write("<html>" & _
+                        "<body bgcolor=" & _
+                        ColorTranslator.ToHtml(txtSample.BackColor) & _
+                        "><font color=" & _
+                        ColorTranslator.ToHtml(txtSample.ForeColor) & _
+                        " face=""" & _
+                        CStr(txtSample.Font.FontFamily.Name) & _
+                        """>" & _
+                        "<p>")
+                If txtSample.Font.Bold = True Then sw.Write("<strong>")
+                If txtSample.Font.Italic = True Then sw.Write("<i>")
+                If txtSample.Font.Underline = True Then sw.Write("<u>")
+                If txtSample.Font.Strikeout = True Then sw.Write("<s>")
+                sw.Write(txtOutput.Text & "</body>" & "</html>")
                 sw.Close()
                 MessageBox.Show("Output has been saved in a text file.")
                 MessageBox.Show("Try 1b: Good")
@@ -393,12 +406,12 @@ Public Class frmMain
                 Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(htmlfilecount) & ".html", True)
                 sw.WriteLine("<html>" & _
                              "<body bgcolor=" & _
-                             CStr(txtSample.BackColor.ToArgb) & _
+                             ColorTranslator.ToHtml(txtSample.BackColor) & _
                              "><font color=" & _
-                             CStr(txtSample.ForeColor.ToArgb) & _
-                             " face=" & _
+                             ColorTranslator.ToHtml(txtSample.ForeColor) & _
+                             " face=""" & _
                              CStr(txtSample.Font.FontFamily.Name) & _
-                             ">" & _
+                             """>" & _
                              "<p>")
                 If txtSample.Font.Bold = True Then sw.WriteLine("<strong>")
                 If txtSample.Font.Italic = True Then sw.WriteLine("<i>")
@@ -411,7 +424,20 @@ Public Class frmMain
             ElseIf IO.File.Exists("Ultra Randomizer Files/output" & CStr(htmlfilecount) & ".html") = False Then
                 MessageBox.Show("Trying 2b")
                 Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(htmlfilecount) & ".html")
-                sw.Write(txtOutput.Text)
+                sw.WriteLine("<html>" & _
+                             "<body bgcolor=" & _
+                             ColorTranslator.ToHtml(txtSample.BackColor) & _
+                             "><font color=" & _
+                             ColorTranslator.ToHtml(txtSample.ForeColor) & _
+                             " face=""" & _
+                             CStr(txtSample.Font.FontFamily.Name) & _
+                             """>" & _
+                             "<p>")
+                If txtSample.Font.Bold = True Then sw.WriteLine("<strong>")
+                If txtSample.Font.Italic = True Then sw.WriteLine("<i>")
+                If txtSample.Font.Underline = True Then sw.WriteLine("<u>")
+                If txtSample.Font.Strikeout = True Then sw.WriteLine("<s>")
+                sw.WriteLine(txtOutput.Text & "</body>" & "</html>")
                 sw.Close()
                 MessageBox.Show("Output has been saved in a HTML file.")
                 MessageBox.Show("Try 2b: Good")
@@ -430,7 +456,7 @@ Public Class frmMain
                 sw.Close()
                 MessageBox.Show("Output has been saved in a text file.")
                 MessageBox.Show("Try 3a: Good")
-            ElseIf IO.File.Exists("Ultra Randomizer Files/output" & CStr(fileCount) & ".html") = False Then
+            ElseIf IO.File.Exists("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt") = False Then
                 MessageBox.Show("Trying 3b")
                 Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt", True)
                 sw.Write(txtOutput.Text)
