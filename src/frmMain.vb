@@ -511,7 +511,7 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Letter draw. With anycase, 1-49 gives lowercase and 51-100 uppercase; otherwise only
+    ''' Letter draw. With anycase, 1-49 gives lowercase and 50-100 uppercase; otherwise only
     ''' lowercase is produced. Uppercase or Lowercase output then comes from
     ''' txtOutput.CharacterCasing rather than from here.
     ''' </summary>
@@ -574,7 +574,7 @@ Public Class frmMain
                 ElseIf rndNum = 26 Then
                     rndChar = "z"
                 End If
-            ElseIf rndr > 50 Then
+            ElseIf rndr >= 50 Then
                 rndNum = Int((26 * Rnd()) + 1)
                 If rndNum = 1 Then
                     rndChar = "A"
@@ -761,10 +761,10 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Runs whenever chkUp is checked or unchecked, and the casing then follows whichever of the
-    ''' three is checked.
+    ''' Runs whenever chkUp or chkLow is checked or unchecked, and the casing then follows whichever
+    ''' of the three is checked.
     ''' </summary>
-    Private Sub chkUp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUp.CheckedChanged
+    Private Sub chkUp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkUp.CheckedChanged, chkLow.CheckedChanged
         If chkUp.Checked = True Then
             txtOutput.CharacterCasing = CharacterCasing.Upper
         ElseIf chkLow.Checked = True Then
