@@ -9,17 +9,22 @@ Public Module Driver
     ''' paths, then creates frmMain as the start does and shows it.
     ''' </summary>
     Public Function StartForm() As frmMain
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        IO.Directory.CreateDirectory(folder)
-        Environment.CurrentDirectory = folder
+        EnterNewFolder()
         Dim form As New frmMain()
         form.Show()
         Return form
     End Function
 
+    Public Sub EnterNewFolder()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(folder)
+        Environment.CurrentDirectory = folder
+    End Sub
+
     ''' <summary>
     ''' Runs act while a timer hands every message box or dialog that opens to answer (by default
-    ''' it is closed), and returns how many were answered.
+    ''' it is closed; a message box, which has no caption here, is always closed), and returns how
+    ''' many were answered.
     ''' </summary>
     Public Function Answering(ByVal act As Action, Optional ByVal answer As Action(Of Form) = Nothing) As Integer
         Dim answered As New List(Of Form)
@@ -32,7 +37,7 @@ Public Module Driver
                         If Not TypeOf open Is frmMain AndAlso open.Visible AndAlso Not answered.Contains(open) Then
                             answered.Add(open)
                             count += 1
-                            If answer Is Nothing Then open.Close() Else answer(open)
+                            If answer Is Nothing OrElse open.Text = "" Then open.Close() Else answer(open)
                         End If
                     Next
                 End Sub
@@ -48,12 +53,12 @@ Public Module Driver
     End Function
 
     ''' <summary>
-    ''' Answers Mono's file dialog: the path goes into the plain combo box that opens empty, then
-    ''' "Open" is clicked.
+    ''' Answers Mono's file dialog: the path goes into the file name, the upper of its two plain combo
+    ''' boxes (the one that opens empty), then "Open" is clicked.
     ''' </summary>
     Public Function Choosing(ByVal path As String) As Action(Of Form)
         Return Sub(dialog)
-                   AllControls(dialog).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = path
+                   AllControls(dialog).Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).First().Text = path
                    Clicking("Open")(dialog)
                End Sub
     End Function
