@@ -4,10 +4,7 @@
 ''' </summary>
 Public Module Driver
 
-    ''' <summary>
-    ''' Moves into a new empty temporary folder, since frmMain_Load and Save Output use relative
-    ''' paths, then creates frmMain as the start does and shows it.
-    ''' </summary>
+    ''' <summary>Moves into a new empty folder, then creates frmMain as the start does and shows it.</summary>
     Public Function StartForm() As frmMain
         EnterNewFolder()
         Dim form As New frmMain()
@@ -15,6 +12,9 @@ Public Module Driver
         Return form
     End Function
 
+    ''' <summary>
+    ''' Moves into a new empty temporary folder, since frmMain_Load and Save Output use relative paths.
+    ''' </summary>
     Public Sub EnterNewFolder()
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
