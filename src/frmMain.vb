@@ -215,9 +215,9 @@ Public Class frmMain
         Dim sCount As Integer
         Dim cCount As Integer
         Try
-            ' Only the first character is tested. "-5" or " 5" is rejected, but "5x" gets through
-            ' to the loop.
-            If Char.IsNumber(CChar(txtCharNum.Text)) Then
+            ' Only the first character is tested for a digit. "-5" or " 5" is rejected, but "5x" gets
+            ' through to the loop. A count of 9000000 or more is too big.
+            If Char.IsNumber(CChar(txtCharNum.Text)) And Val(txtCharNum.Text) < 9000000 Then
                 If Continuous = False Then
                     Dim rndr As Integer
                     txtOutput.Clear()
@@ -245,8 +245,8 @@ Public Class frmMain
                             End If
                         ElseIf rndr > nl And rndr < nh Then
                             If Numbers = True Then
-                                ' Digits come from Int(9 * Rnd() + 1), which is 1 to 9.
-                                txtOutput.AppendText(CStr(Int((9 * Rnd()) + 1)))
+                                ' Digits come from Int(10 * Rnd()), which is 0 to 9.
+                                txtOutput.AppendText(CStr(Int(10 * Rnd())))
                                 sCount += 1
                             End If
                         ElseIf rndr < ll Then
@@ -264,7 +264,7 @@ Public Class frmMain
                                 End If
                             ElseIf rndr > 7 And rndr < 10 Then
                                 If Numbers = True Then
-                                    txtOutput.AppendText(CStr(Int((9 * Rnd()) + 1)))
+                                    txtOutput.AppendText(CStr(Int(10 * Rnd())))
                                     sCount += 1
                                 End If
                             End If
@@ -288,7 +288,7 @@ Public Class frmMain
                             End If
                         ElseIf rndr > nl And rndr < nh Then
                             If Numbers = True Then
-                                txtOutput.AppendText(CStr(Int((9 * Rnd()) + 1)))
+                                txtOutput.AppendText(CStr(Int(10 * Rnd())))
                                 cCount += 1
                             End If
                         ElseIf rndr < ll Then
@@ -306,7 +306,7 @@ Public Class frmMain
                                 End If
                             ElseIf rndr > 7 And rndr < 10 Then
                                 If Numbers = True Then
-                                    txtOutput.AppendText(CStr(Int((9 * Rnd()) + 1)))
+                                    txtOutput.AppendText(CStr(Int(10 * Rnd())))
                                     cCount += 1
                                 End If
                             End If
@@ -314,7 +314,7 @@ Public Class frmMain
                     Loop
                 End If
             Else
-                If txtCharNum.Text = "9000000" Then
+                If Val(txtCharNum.Text) >= 9000000 Then
                     MessageBox.Show("That number is too big.")
                 Else
                     MessageBox.Show("That number cannot be used.")
@@ -367,7 +367,7 @@ Public Class frmMain
                 If txtSample.Font.Italic = True Then sw.Write("<i>")
                 If txtSample.Font.Underline = True Then sw.Write("<u>")
                 If txtSample.Font.Strikeout = True Then sw.Write("<s>")
-                sw.Write(txtOutput.Text & "</body>" & "</html>")
+                sw.Write(Net.WebUtility.HtmlEncode(txtOutput.Text) & "</body>" & "</html>")
                 sw.Close()
                 MessageBox.Show("Output has been saved in a text file.")
                 MessageBox.Show("Try 1a: Good")
@@ -387,7 +387,7 @@ Public Class frmMain
                 If txtSample.Font.Italic = True Then sw.Write("<i>")
                 If txtSample.Font.Underline = True Then sw.Write("<u>")
                 If txtSample.Font.Strikeout = True Then sw.Write("<s>")
-                sw.Write(txtOutput.Text & "</body>" & "</html>")
+                sw.Write(Net.WebUtility.HtmlEncode(txtOutput.Text) & "</body>" & "</html>")
                 sw.Close()
                 MessageBox.Show("Output has been saved in a text file.")
                 MessageBox.Show("Try 1b: Good")
@@ -417,7 +417,7 @@ Public Class frmMain
                 If txtSample.Font.Italic = True Then sw.WriteLine("<i>")
                 If txtSample.Font.Underline = True Then sw.WriteLine("<u>")
                 If txtSample.Font.Strikeout = True Then sw.WriteLine("<s>")
-                sw.WriteLine(txtOutput.Text & "</body>" & "</html>")
+                sw.WriteLine(Net.WebUtility.HtmlEncode(txtOutput.Text) & "</body>" & "</html>")
                 sw.Close()
                 MessageBox.Show("Output has been saved in a HTML file.")
                 MessageBox.Show("Try 2a: Good")
@@ -437,7 +437,7 @@ Public Class frmMain
                 If txtSample.Font.Italic = True Then sw.WriteLine("<i>")
                 If txtSample.Font.Underline = True Then sw.WriteLine("<u>")
                 If txtSample.Font.Strikeout = True Then sw.WriteLine("<s>")
-                sw.WriteLine(txtOutput.Text & "</body>" & "</html>")
+                sw.WriteLine(Net.WebUtility.HtmlEncode(txtOutput.Text) & "</body>" & "</html>")
                 sw.Close()
                 MessageBox.Show("Output has been saved in a HTML file.")
                 MessageBox.Show("Try 2b: Good")
@@ -797,7 +797,7 @@ Public Class frmMain
                         txtOutput.AppendText(rndChar)
                         pCount += 1
                     ElseIf rndNum2 > 5 Then
-                        txtOutput.AppendText(CStr(Int((9 * Rnd()) + 1)))
+                        txtOutput.AppendText(CStr(Int(10 * Rnd())))
                         pCount += 1
                     End If
 
@@ -815,7 +815,7 @@ Public Class frmMain
                         txtOutput.AppendText(rndChar)
                         cCount += 1
                     ElseIf rndNum2 > 5 Then
-                        txtOutput.AppendText(CStr(Int((9 * Rnd()) + 1)))
+                        txtOutput.AppendText(CStr(Int(10 * Rnd())))
                         cCount += 1
                     End If
 
@@ -835,14 +835,14 @@ Public Class frmMain
             txtOutput.Clear()
             Do
                 createChar(sender, e)
-                txtOutput.AppendText(CStr(Int((9 * Rnd()) + 1)))
+                txtOutput.AppendText(CStr(Int(10 * Rnd())))
                 txtOutput.AppendText(rndChar)
                 cCount += 1
             Loop Until cCount = 4
         Else
             Do
                 createChar(sender, e)
-                txtOutput.AppendText(CStr(Int((9 * Rnd()) + 1)))
+                txtOutput.AppendText(CStr(Int(10 * Rnd())))
                 txtOutput.AppendText(rndChar)
                 cCount += 1
             Loop Until cCount = 4
