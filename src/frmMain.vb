@@ -348,19 +348,19 @@ Public Class frmMain
             ' Files go in "Ultra Randomizer Files" relative to the working directory, which
             ' frmMain_Load creates. fileCount starts at 0 each run and skips taken names: with
             ' output1.txt and output2.txt present, this writes output3.txt.
-            If IO.File.Exists("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt") Then
+            If IO.File.Exists("Ultra Randomizer Files/output" & fileCount & ".txt") Then
                 MessageBox.Show("Trying 1a")
                 Do
                     fileCount += 1
-                Loop While IO.File.Exists("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt")
-                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt", True)
+                Loop While IO.File.Exists("Ultra Randomizer Files/output" & fileCount & ".txt")
+                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & fileCount & ".txt", True)
                 sw.Write("<html>" & _
                         "<body bgcolor=" & _
                         ColorTranslator.ToHtml(txtSample.BackColor) & _
                         "><font color=" & _
                         ColorTranslator.ToHtml(txtSample.ForeColor) & _
                         " face=""" & _
-                        CStr(txtSample.Font.FontFamily.Name) & _
+                        txtSample.Font.FontFamily.Name & _
                         """>" & _
                         "<p>")
                 If txtSample.Font.Bold = True Then sw.Write("<strong>")
@@ -371,16 +371,16 @@ Public Class frmMain
                 sw.Close()
                 MessageBox.Show("Output has been saved in a text file.")
                 MessageBox.Show("Try 1a: Good")
-            ElseIf IO.File.Exists("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt") = False Then
+            ElseIf IO.File.Exists("Ultra Randomizer Files/output" & fileCount & ".txt") = False Then
                 MessageBox.Show("Trying 1b")
-                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt")
+                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & fileCount & ".txt")
                 sw.Write("<html>" & _
                         "<body bgcolor=" & _
                         ColorTranslator.ToHtml(txtSample.BackColor) & _
                         "><font color=" & _
                         ColorTranslator.ToHtml(txtSample.ForeColor) & _
                         " face=""" & _
-                        CStr(txtSample.Font.FontFamily.Name) & _
+                        txtSample.Font.FontFamily.Name & _
                         """>" & _
                         "<p>")
                 If txtSample.Font.Bold = True Then sw.Write("<strong>")
@@ -398,19 +398,19 @@ Public Class frmMain
             ' htmlfilecount counts .html names apart from fileCount, so output1.txt and
             ' output1.html can both exist.
             htmlfilecount += 1
-            If IO.File.Exists("Ultra Randomizer Files/output" & CStr(htmlfilecount) & ".html") Then
+            If IO.File.Exists("Ultra Randomizer Files/output" & htmlfilecount & ".html") Then
                 MessageBox.Show("Trying 2a")
                 Do
                     htmlfilecount += 1
-                Loop While IO.File.Exists("Ultra Randomizer Files/output" & CStr(htmlfilecount) & ".html")
-                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(htmlfilecount) & ".html", True)
+                Loop While IO.File.Exists("Ultra Randomizer Files/output" & htmlfilecount & ".html")
+                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & htmlfilecount & ".html", True)
                 sw.WriteLine("<html>" & _
                              "<body bgcolor=" & _
                              ColorTranslator.ToHtml(txtSample.BackColor) & _
                              "><font color=" & _
                              ColorTranslator.ToHtml(txtSample.ForeColor) & _
                              " face=""" & _
-                             CStr(txtSample.Font.FontFamily.Name) & _
+                             txtSample.Font.FontFamily.Name & _
                              """>" & _
                              "<p>")
                 If txtSample.Font.Bold = True Then sw.WriteLine("<strong>")
@@ -421,16 +421,16 @@ Public Class frmMain
                 sw.Close()
                 MessageBox.Show("Output has been saved in a HTML file.")
                 MessageBox.Show("Try 2a: Good")
-            ElseIf IO.File.Exists("Ultra Randomizer Files/output" & CStr(htmlfilecount) & ".html") = False Then
+            ElseIf IO.File.Exists("Ultra Randomizer Files/output" & htmlfilecount & ".html") = False Then
                 MessageBox.Show("Trying 2b")
-                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(htmlfilecount) & ".html")
+                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & htmlfilecount & ".html")
                 sw.WriteLine("<html>" & _
                              "<body bgcolor=" & _
                              ColorTranslator.ToHtml(txtSample.BackColor) & _
                              "><font color=" & _
                              ColorTranslator.ToHtml(txtSample.ForeColor) & _
                              " face=""" & _
-                             CStr(txtSample.Font.FontFamily.Name) & _
+                             txtSample.Font.FontFamily.Name & _
                              """>" & _
                              "<p>")
                 If txtSample.Font.Bold = True Then sw.WriteLine("<strong>")
@@ -446,19 +446,19 @@ Public Class frmMain
         ElseIf htmlfile = False And chkNoStyle.Checked = True Then
             MessageBox.Show("Trying 3")
             fileCount += 1
-            If IO.File.Exists("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt") Then
+            If IO.File.Exists("Ultra Randomizer Files/output" & fileCount & ".txt") Then
                 MessageBox.Show("Trying 3a")
                 Do
                     fileCount += 1
-                Loop While IO.File.Exists("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt")
-                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt", True)
+                Loop While IO.File.Exists("Ultra Randomizer Files/output" & fileCount & ".txt")
+                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & fileCount & ".txt", True)
                 sw.Write(txtOutput.Text)
                 sw.Close()
                 MessageBox.Show("Output has been saved in a text file.")
                 MessageBox.Show("Try 3a: Good")
-            ElseIf IO.File.Exists("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt") = False Then
+            ElseIf IO.File.Exists("Ultra Randomizer Files/output" & fileCount & ".txt") = False Then
                 MessageBox.Show("Trying 3b")
-                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & CStr(fileCount) & ".txt", True)
+                Dim sw As New IO.StreamWriter("Ultra Randomizer Files/output" & fileCount & ".txt", True)
                 sw.Write(txtOutput.Text)
                 sw.Close()
                 MessageBox.Show("Output has been saved in a text file.")
@@ -961,7 +961,7 @@ Public Class frmMain
         With LetterTT
             ' Shows the slider's place in its 28-step range; value 26 gives (26 - 12) / 28 = 50%.
             ' At value 12 the band 12 < r < 12 is empty, and letters come only from draws 2 and 3.
-            .SetToolTip(lcBar, CStr(CInt(((lcBar.Value - 12) / 28) * 100)) & "%")
+            .SetToolTip(lcBar, CInt(((lcBar.Value - 12) / 28) * 100) & "%")
         End With
         lh = lcBar.Value
     End Sub
@@ -969,7 +969,7 @@ Public Class frmMain
     Private Sub ncBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ncBar.Scroll
         With NumberTT
             ' Same scale over 42-70. At 42, digits come only from draws 8 and 9.
-            .SetToolTip(ncBar, CStr(CInt(((ncBar.Value - 42) / 28) * 100)) & "%")
+            .SetToolTip(ncBar, CInt(((ncBar.Value - 42) / 28) * 100) & "%")
         End With
         nh = ncBar.Value
     End Sub
@@ -977,7 +977,7 @@ Public Class frmMain
     Private Sub scBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles scBar.Scroll
         With SymbolTT
             ' Same scale over 72-100. At 72, symbols come only from draws 5 and 6.
-            .SetToolTip(scBar, CStr(CInt(((scBar.Value - 72) / 28) * 100)) & "%")
+            .SetToolTip(scBar, CInt(((scBar.Value - 72) / 28) * 100) & "%")
         End With
         sh = scBar.Value
     End Sub
