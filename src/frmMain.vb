@@ -961,7 +961,7 @@ Public Class frmMain
         With LetterTT
             ' Shows the slider's place in its 28-step range; value 26 gives (26 - 12) / 28 = 50%.
             ' At value 12 the band 12 < r < 12 is empty, and letters come only from draws 2 and 3.
-            .SetToolTip(lcBar, CInt(((lcBar.Value - 12) / 28) * 100) & "%")
+            .SetToolTip(lcBar, CInt(((lcBar.Value - lcBar.Minimum) / 28) * 100) & "%")
         End With
         lh = lcBar.Value
     End Sub
@@ -969,7 +969,7 @@ Public Class frmMain
     Private Sub ncBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ncBar.Scroll
         With NumberTT
             ' Same scale over 42-70. At 42, digits come only from draws 8 and 9.
-            .SetToolTip(ncBar, CInt(((ncBar.Value - 42) / 28) * 100) & "%")
+            .SetToolTip(ncBar, CInt(((ncBar.Value - ncBar.Minimum) / 28) * 100) & "%")
         End With
         nh = ncBar.Value
     End Sub
@@ -977,7 +977,7 @@ Public Class frmMain
     Private Sub scBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles scBar.Scroll
         With SymbolTT
             ' Same scale over 72-100. At 72, symbols come only from draws 5 and 6.
-            .SetToolTip(scBar, CInt(((scBar.Value - 72) / 28) * 100) & "%")
+            .SetToolTip(scBar, CInt(((scBar.Value - scBar.Minimum) / 28) * 100) & "%")
         End With
         sh = scBar.Value
     End Sub
